@@ -62,9 +62,12 @@ Public Class Form1
 
         varTheoreticalSpeed = HScrollBarTheoreticalSpeed.Value * 1000 * 1000
         ' Both sliders keep the default LargeChange of 10, so dragging tops out at Maximum minus
-        ' 9: 200 Mbit/s and 100 percent. A slider at 0 makes this rate 0, and the Double division
-        ' below then gives Infinity or NaN rather than an error.
+        ' 9: 200 Mbit/s and 100 percent. A slider at 0 makes this rate 0, so a message asks for a speed.
         varBitsPerSecond = varTheoreticalSpeed * (HScrollBarEfficiency.Value / 100)
+        If varBitsPerSecond = 0 Then
+            MsgBox("Please set the modem's speed and efficiency above 0.", vbExclamation, "Example Labs")
+            Exit Sub
+        End If
 
         ' Do Time Calculations in Seconds first
 
@@ -76,16 +79,13 @@ Public Class Form1
         ' Example: 90061 s is 1 day, and the 3661 s remainder gives 1 hour, 1 minute and 1 second.
         ' Int floors, so fractional seconds are dropped.
         varWholeDays = Int(varTotalSeconds / 86400)
-        varTemp = (varTotalSeconds / 86400 - varWholeDays) 'to recover resulting decimal fraction
-        varTemp = varTemp * 86400  ' to convert to hours in seconds
+        varTemp = varTotalSeconds Mod 86400 'the seconds left over for hours
 
         varWholeHours = Int(varTemp / 3600)
-        varTemp = (varTemp / 3600 - varWholeHours)
-        varTemp = varTemp * 3600
+        varTemp = varTemp Mod 3600
 
         varWholeMinutes = Int(varTemp / 60)
-        varTemp = varTemp / 60 - varWholeMinutes
-        varTemp = varTemp * 60
+        varTemp = varTemp Mod 60
 
         varWholeSeconds = (Int(varTemp))
 
@@ -147,14 +147,12 @@ Public Class Form1
     End Sub
 
     Private Sub BackColourToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles BackColourToolStripMenuItem.Click
-        ' The dialog result is not checked, so on Cancel the dialog's current Color is still
-        ' applied.
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         Me.BackColor = ColorDialog1.Color
     End Sub
 
     Private Sub TextColourToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TextColourToolStripMenuItem.Click
-        ColorDialog1.ShowDialog()
+        If ColorDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
         Me.txtFileSize.ForeColor = ColorDialog1.Color
         Me.txtBytes.ForeColor = ColorDialog1.Color
         Me.txtBits.ForeColor = ColorDialog1.Color
@@ -166,6 +164,7 @@ Public Class Form1
         txtFileSize.ForeColor = Color.Black
         txtBytes.ForeColor = Color.Black
         txtBits.ForeColor = Color.Black
+        txtSeconds.ForeColor = Color.Red
 
     End Sub
 

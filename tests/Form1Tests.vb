@@ -35,9 +35,9 @@ Public Class Form1Tests
 
     ''' <summary>
     ''' Does <paramref name="action"/>, which opens a modal dialog; once the dialog captioned
-    ''' <paramref name="caption"/> is open, presses its OK button and returns the dialog.
+    ''' <paramref name="caption"/> is open, presses its <paramref name="button"/> and returns the dialog.
     ''' </summary>
-    Private Shared Function PressOK(caption As String, action As Action) As Form
+    Private Shared Function PressOK(caption As String, action As Action, Optional button As String = "OK") As Form
         Dim dialog As Form = Nothing
         Using timer As New Timer() With {.Interval = 100}
             AddHandler timer.Tick,
@@ -45,7 +45,7 @@ Public Class Form1Tests
                     dialog = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Text = caption)
                     If dialog Is Nothing Then Return
                     timer.Stop()
-                    dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+                    dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = button).PerformClick()
                 End Sub
             timer.Start()
             action()
@@ -81,6 +81,9 @@ Public Class Form1Tests
 
         Assert.Equal(879609.3, Double.Parse(form.txtSeconds.Text), 1)
         Assert.Equal({"10", "4", "20", "9"}, Results())
+
+        Calculate("15625", form.optKB, 1, 100) ' exactly 128 s
+        Assert.Equal({"0", "0", "2", "8"}, Results())
     End Sub
 
     <Fact>
@@ -134,6 +137,11 @@ Public Class Form1Tests
         Assert.Equal(0, form.HScrollBarEfficiency.Value)
         Assert.Equal({"0", "0"}, {form.lblDLSpeedMBPS.Text, form.lblPercentEfficiency.Text})
         Assert.Equal({"0", "0", "0", "0"}, Results())
+
+        ' Calculate with the sliders at 0 asks for a speed and leaves the results alone.
+        PressOK("Example Labs", AddressOf form.btnCalculate.PerformClick)
+        Assert.Equal("", form.txtSeconds.Text)
+        Assert.Equal({"0", "0", "0", "0"}, Results())
     End Sub
 
     <Fact>
@@ -141,6 +149,10 @@ Public Class Form1Tests
         form.ColorDialog1.Color = Color.Teal
         PressOK("Color", AddressOf form.BackColourToolStripMenuItem.PerformClick)
 
+        Assert.Equal(Color.Teal.ToArgb(), form.BackColor.ToArgb())
+
+        form.ColorDialog1.Color = Color.Red
+        PressOK("Color", AddressOf form.BackColourToolStripMenuItem.PerformClick, "Cancel")
         Assert.Equal(Color.Teal.ToArgb(), form.BackColor.ToArgb())
     End Sub
 
@@ -151,6 +163,10 @@ Public Class Form1Tests
 
         Assert.All({form.txtFileSize, form.txtBytes, form.txtBits, form.txtSeconds},
                    Sub(box) Assert.Equal(Color.Teal.ToArgb(), box.ForeColor.ToArgb()))
+
+        form.ColorDialog1.Color = Color.Red
+        PressOK("Color", AddressOf form.TextColourToolStripMenuItem.PerformClick, "Cancel")
+        Assert.Equal(Color.Teal.ToArgb(), form.txtFileSize.ForeColor.ToArgb())
     End Sub
 
     <Fact>
@@ -159,11 +175,13 @@ Public Class Form1Tests
         form.txtFileSize.ForeColor = Color.Teal
         form.txtBytes.ForeColor = Color.Teal
         form.txtBits.ForeColor = Color.Teal
+        form.txtSeconds.ForeColor = Color.Teal
 
         form.ResetDefaultsToolStripMenuItem.PerformClick()
 
         Assert.Equal(Color.AntiqueWhite, form.BackColor)
         Assert.All({form.txtFileSize, form.txtBytes, form.txtBits}, Sub(box) Assert.Equal(Color.Black, box.ForeColor))
+        Assert.Equal(Color.Red, form.txtSeconds.ForeColor) ' as the designer sets it
     End Sub
 
     <Fact>
