@@ -37,7 +37,7 @@ Public Class Form1Tests
     ''' Does <paramref name="action"/>, which opens a modal dialog; once the dialog captioned
     ''' <paramref name="caption"/> is open, presses its <paramref name="button"/> and returns the dialog.
     ''' </summary>
-    Private Shared Function PressOK(caption As String, action As Action, Optional button As String = "OK") As Form
+    Private Shared Function PressDialogButton(caption As String, action As Action, Optional button As String = "OK") As Form
         Dim dialog As Form = Nothing
         Using timer As New Timer() With {.Interval = 100}
             AddHandler timer.Tick,
@@ -139,7 +139,7 @@ Public Class Form1Tests
         Assert.Equal({"0", "0", "0", "0"}, Results())
 
         ' Calculate with the sliders at 0 asks for a speed and leaves the results alone.
-        PressOK("Example Labs", AddressOf form.btnCalculate.PerformClick)
+        PressDialogButton("Example Labs", AddressOf form.btnCalculate.PerformClick)
         Assert.Equal("", form.txtSeconds.Text)
         Assert.Equal({"0", "0", "0", "0"}, Results())
     End Sub
@@ -147,25 +147,25 @@ Public Class Form1Tests
     <Fact>
     Public Sub BackColourTakesTheDialogsColour()
         form.ColorDialog1.Color = Color.Teal
-        PressOK("Color", AddressOf form.BackColourToolStripMenuItem.PerformClick)
+        PressDialogButton("Color", AddressOf form.BackColourToolStripMenuItem.PerformClick)
 
         Assert.Equal(Color.Teal.ToArgb(), form.BackColor.ToArgb())
 
         form.ColorDialog1.Color = Color.Red
-        PressOK("Color", AddressOf form.BackColourToolStripMenuItem.PerformClick, "Cancel")
+        PressDialogButton("Color", AddressOf form.BackColourToolStripMenuItem.PerformClick, "Cancel")
         Assert.Equal(Color.Teal.ToArgb(), form.BackColor.ToArgb())
     End Sub
 
     <Fact>
     Public Sub TextColourTakesTheDialogsColour()
         form.ColorDialog1.Color = Color.Teal
-        PressOK("Color", AddressOf form.TextColourToolStripMenuItem.PerformClick)
+        PressDialogButton("Color", AddressOf form.TextColourToolStripMenuItem.PerformClick)
 
         Assert.All({form.txtFileSize, form.txtBytes, form.txtBits, form.txtSeconds},
                    Sub(box) Assert.Equal(Color.Teal.ToArgb(), box.ForeColor.ToArgb()))
 
         form.ColorDialog1.Color = Color.Red
-        PressOK("Color", AddressOf form.TextColourToolStripMenuItem.PerformClick, "Cancel")
+        PressDialogButton("Color", AddressOf form.TextColourToolStripMenuItem.PerformClick, "Cancel")
         Assert.Equal(Color.Teal.ToArgb(), form.txtFileSize.ForeColor.ToArgb())
     End Sub
 
@@ -186,7 +186,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub AboutShowsTheMessageBox()
-        Dim box = PressOK("Example Labs", AddressOf form.AboutToolStripMenuItem.PerformClick)
+        Dim box = PressDialogButton("Example Labs", AddressOf form.AboutToolStripMenuItem.PerformClick)
 
         ' Mono's message box keeps its text in this field.
         Assert.Equal("Download Speed Estimator - By Alex Rowe",
