@@ -116,7 +116,7 @@ Public Class Form1
         End
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles btnClear.Click
         '-------------------  CLEAR INPUT BOXES ------------------------------
         txtFileSize.Text = ""
         txtBytes.Text = ""

@@ -129,7 +129,7 @@ Public Class Form1Tests
         Scroll(form.HScrollBarTheoreticalSpeed, 10)
         Scroll(form.HScrollBarEfficiency, 100)
 
-        form.Button2.PerformClick()
+        form.btnClear.PerformClick()
 
         Assert.All({form.txtFileSize, form.txtBytes, form.txtBits, form.txtSeconds}, Sub(box) Assert.Equal("", box.Text))
         Assert.All({form.optKB, form.optMB, form.optGB, form.optTB}, Sub(unit) Assert.False(unit.Checked))
