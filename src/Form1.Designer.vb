@@ -26,7 +26,7 @@ Partial Class Form1
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ColourToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.BackColourToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TextColourToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ResetDefaultsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -74,7 +74,7 @@ Partial Class Form1
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.AboutToolStripMenuItem, Me.ToolStripMenuItem1, Me.QuitToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.AboutToolStripMenuItem, Me.ColourToolStripMenuItem, Me.QuitToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(356, 24)
@@ -93,12 +93,12 @@ Partial Class Form1
         Me.AboutToolStripMenuItem.Size = New System.Drawing.Size(52, 20)
         Me.AboutToolStripMenuItem.Text = "About"
         '
-        'ToolStripMenuItem1
+        'ColourToolStripMenuItem
         '
-        Me.ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BackColourToolStripMenuItem, Me.TextColourToolStripMenuItem, Me.ResetDefaultsToolStripMenuItem})
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(55, 20)
-        Me.ToolStripMenuItem1.Text = "Colour"
+        Me.ColourToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BackColourToolStripMenuItem, Me.TextColourToolStripMenuItem, Me.ResetDefaultsToolStripMenuItem})
+        Me.ColourToolStripMenuItem.Name = "ColourToolStripMenuItem"
+        Me.ColourToolStripMenuItem.Size = New System.Drawing.Size(55, 20)
+        Me.ColourToolStripMenuItem.Text = "Colour"
         '
         'BackColourToolStripMenuItem
         '
@@ -540,7 +540,7 @@ Partial Class Form1
     Friend WithEvents HScrollBarEfficiency As System.Windows.Forms.HScrollBar
     Friend WithEvents HScrollBarTheoreticalSpeed As System.Windows.Forms.HScrollBar
     Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ColourToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BackColourToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TextColourToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ResetDefaultsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
