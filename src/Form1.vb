@@ -116,7 +116,7 @@ Public Class Form1
         End
     End Sub
 
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles btnClear.Click
+    Private Sub btnClear_Click(sender As Object, e As EventArgs) Handles btnClear.Click
         '-------------------  CLEAR INPUT BOXES ------------------------------
         txtFileSize.Text = ""
         txtBytes.Text = ""
